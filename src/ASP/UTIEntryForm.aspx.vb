@@ -9,46 +9,6 @@ Namespace ASP
 Partial Public Class ns_utientryform_aspx
     Inherits NS_UTIEntryForm
 #Region "Controls"
-    Protected WithEvents ScriptManager1 As System.Web.UI.ScriptManager
-    Protected WithEvents updateProgress1 As System.Web.UI.UpdateProgress
-
-    Protected WithEvents POne As System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PTwo As System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PThree As System.Web.UI.HtmlControls.HtmlGenericControl
-
-    Protected WithEvents txtDiagnosis As System.Web.UI.HtmlControls.HtmlTextArea
-    Protected WithEvents btnDiagnosis As System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents txtSearch As System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents DivSearch As System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents DivDiagno As System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents btnClose2 As System.Web.UI.HtmlControls.HtmlInputButton
-    Protected WithEvents hdnDiagcodes As System.Web.UI.HtmlControls.HtmlInputHidden
-
-    Protected WithEvents DivDiagnosis As System.Web.UI.HtmlControls.HtmlGenericControl
-
-
-    Protected WithEvents txtBriefHistory As System.Web.UI.HtmlControls.HtmlTextArea
-    Protected WithEvents txtDeviceInsDate As System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtEventDate As System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtCatheterDays As System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtEventTypes As System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtPatTransferTo As System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents chkFever As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkUrgency As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkFrequency As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkDysuria As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkSupTenderness As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkVertebralAngle As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkPainTenderness As System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    Protected WithEvents chkBelowAgeFever As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkHypothermia As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkApnea As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkBradycardia As System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents chkVomiting As System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-
 #End Region
 
     Private Shared __initialized As Boolean

@@ -1,0 +1,47 @@
+''' <summary>
+''' The rules the jobs rest on: how the lab grid is laid out, and what a failing handler does.
+''' </summary>
+Public Class RuleTests
+
+    <Fact>
+    Public Sub TheLabGridHidesARepeatedProcedureColumnAndShowsTenResultsAtMost()
+        Dim ptNo As String = NewPatient(46)
+        Dim results As String = String.Join(", ", Enumerable.Range(1, 11).Select(Function(d) $"('{ptNo}', 'IP1', 'LAB101', '2026-12-{d:00} 07:00:00', NULL, {d}, 'x')"))
+        Db.Run($"INSERT INTO LAB_RESULT VALUES {results};")
+        Db.Run("UPDATE UTI_PROCEDURE_MAP SET PD_CODE = 'LAB101' WHERE UPN_COLUMN = 2;")
+        Try
+            Dim form As Browser = Browser.Open(ptNo, "IP1")
+
+            Assert.Contains("$('#SecondProc').css('display','none');", form.Page)
+            Assert.Contains("$('.clsSecondProc').css('display','none');", form.Page)
+            Assert.DoesNotContain("$('#ThirdProc').css('display','none');", form.Page)
+            Assert.Equal("", form.Value("hdnProc2"))
+            Assert.Equal("10/12/2026 07:00:00 AM", form.Text("txtLabDate10"))
+            Assert.Equal("10 x", form.Text("txtLabTLC10"))
+            Assert.DoesNotContain("11/12/2026 07:00:00 AM", form.Page)
+            Assert.DoesNotContain("$('#labRes10').css('display','none');", form.Page)
+        Finally
+            Db.Run("UPDATE UTI_PROCEDURE_MAP SET PD_CODE = 'LAB205' WHERE UPN_COLUMN = 2;")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AFailingHandlerIsLoggedAndThePageStillRenders()
+        Dim ptNo As String = NewPatient(46)
+        Dim before As Integer = LogLines()
+
+        ' Without Pt_No in the address the age lookup fails.
+        Dim form As Browser = Browser.Open(ptNo, "IP1")
+        form.Open("/NS/UTIEntryForm.aspx?IpNo=IP1&DoCode=D01")
+        Assert.Contains("id=""txtEventDate""", form.Page)
+        Assert.Equal(before + 1, LogLines())
+
+        ' A serial that is no number makes the save fail.
+        form = Browser.Open(ptNo, "IP1")
+        form.Post("__EVENTTARGET", "btnSave", "txtEventDate", "10/12/2026 09:30:00 AM", "hdnNewPageMode", "x")
+        Assert.Contains("ShowError('Error','Error while saving data');", form.Page)
+        Assert.Equal(before + 2, LogLines())
+        Assert.Equal("0", Db.Run($"SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'")(0))
+    End Sub
+
+End Class

@@ -14,6 +14,14 @@ Public Class JobTests
                       "SELECT MAX(UEN_SLNO) FROM UTI_ENTRY;")(0)
     End Function
 
+    ''' <summary>Opens the patient's form, lists the previous entries and opens the first one.</summary>
+    Private Shared Function OpenFirstPreviousEntry(ByVal ptNo As String) As Browser
+        Dim form As Browser = Browser.Open(ptNo, "IP1")
+        form.Post("btnView", "View Previous")
+        form.Post("RptItemDetails$ctl01$imgView.x", "4", "RptItemDetails$ctl01$imgView.y", "4")
+        Return form
+    End Function
+
     <Theory>
     <InlineData(46, "tblPatOptionBelowAge", "1")>
     <InlineData(1, "tblPatOptionAnyAge", "0")>
@@ -89,10 +97,8 @@ Public Class JobTests
     Public Sub TheViewIconOpensTheStoredEntryInTheForm()
         Dim ptNo As String = NewPatient(46)
         Dim serial As String = StoreEntry(ptNo, "2026-12-10 09:30:00")
-        Dim form As Browser = Browser.Open(ptNo, "IP1")
-        form.Post("btnView", "View Previous")
 
-        form.Post("RptItemDetails$ctl01$imgView.x", "4", "RptItemDetails$ctl01$imgView.y", "4")
+        Dim form As Browser = OpenFirstPreviousEntry(ptNo)
 
         Assert.Equal(serial, form.Value("hdnNewPageMode"))
         Assert.Equal("Cystitis", form.Text("txtDiagnosis"))
@@ -113,9 +119,7 @@ Public Class JobTests
     Public Sub CloseGoesBackToANewEntrySoTheNextSaveAddsOne()
         Dim ptNo As String = NewPatient(46)
         Dim serial As String = StoreEntry(ptNo, "2026-12-10 09:30:00")
-        Dim form As Browser = Browser.Open(ptNo, "IP1")
-        form.Post("btnView", "View Previous")
-        form.Post("RptItemDetails$ctl01$imgView.x", "4", "RptItemDetails$ctl01$imgView.y", "4")
+        Dim form As Browser = OpenFirstPreviousEntry(ptNo)
         Assert.Equal(serial, form.Value("hdnNewPageMode"))
 
         form.Post("__EVENTTARGET", "btClose")

@@ -7,11 +7,11 @@ Public Class JobTests
 
     ''' <summary>An entry of the patient stored as the form stores one, with antibiotic courses 1 and 4.</summary>
     Private Shared Function StoreEntry(ByVal ptNo As String, ByVal eventDate As String, Optional ByVal doCode As String = "D01") As String
-        Return Db.Run($"INSERT INTO UTI_ENTRY (PT_NO, IP_NO, DO_CODE, UEC_DIAGNOSIS, UED_EVENTDATE, UEC_CATHETERDAYS, UEC_ANYAGEFEVER, UEC_URGENCY, UEC_BLOODCULTURE, UEC_PATIENTOUTCOME) " &
-                      $"VALUES ('{ptNo}', 'IP1', '{doCode}', 'Cystitis', {If(eventDate Is Nothing, "NULL", "'" & eventDate & "'")}, '4', 'Y', 'N', 'Y', 'Recovered'); " &
+        Return Db.Run("INSERT INTO UTI_ENTRY (PT_NO, IP_NO, DO_CODE, UEC_DIAGNOSIS, UED_EVENTDATE, UEC_CATHETERDAYS, UEC_ANYAGEFEVER, UEC_URGENCY, UEC_BLOODCULTURE, UEC_PATIENTOUTCOME) " &
+                      "VALUES (@p0, 'IP1', @p1, 'Cystitis', @p2, '4', 'Y', 'N', 'Y', 'Recovered'); " &
                       "INSERT INTO UTI_ENTRY_DETAIL (UEN_SLNO, UAN_CNT, UAC_NAME, UAD_STARTDATE, UAC_DAYS) VALUES " &
                       "(last_insert_rowid(), 1, 'Ceftriaxone', '2026-12-10 10:00:00', '5'), ((SELECT MAX(UEN_SLNO) FROM UTI_ENTRY), 4, 'Amikacin', '2026-12-12 18:45:00', '3'); " &
-                      "SELECT MAX(UEN_SLNO) FROM UTI_ENTRY;")(0)
+                      "SELECT MAX(UEN_SLNO) FROM UTI_ENTRY;", ptNo, doCode, eventDate)(0)
     End Function
 
     ''' <summary>Opens the patient's form, lists the previous entries and opens the first one.</summary>
@@ -27,9 +27,9 @@ Public Class JobTests
     <InlineData(1, "tblPatOptionAnyAge", "0")>
     Public Sub OpenShowsTheSymptomsForTheAgeTheLabGridAndTheRecordedDiagnoses(ByVal age As Integer, ByVal hiddenList As String, ByVal ageComp As String)
         Dim ptNo As String = NewPatient(age)
-        Db.Run($"INSERT INTO IP_DIAGNOSIS VALUES ('{ptNo}', 'IP1', 'N39.0', 'Urinary tract infection'), ('{ptNo}', 'IP1', 'E11.9', 'Type 2 diabetes'); " &
-               $"INSERT INTO LAB_RESULT VALUES ('{ptNo}', 'IP1', 'LAB101', '2026-12-01 10:05:00', NULL, 14200, 'cells/cumm'), " &
-               $"('{ptNo}', 'IP1', 'MIC310', '2026-12-03 08:45:00', 'E. coli', NULL, 'CFU/ml');")
+        Db.Run("INSERT INTO IP_DIAGNOSIS VALUES (@p0, 'IP1', 'N39.0', 'Urinary tract infection'), (@p0, 'IP1', 'E11.9', 'Type 2 diabetes'); " &
+               "INSERT INTO LAB_RESULT VALUES (@p0, 'IP1', 'LAB101', '2026-12-01 10:05:00', NULL, 14200, 'cells/cumm'), " &
+               "(@p0, 'IP1', 'MIC310', '2026-12-03 08:45:00', 'E. coli', NULL, 'CFU/ml');", ptNo)
 
         Dim form As Browser = Browser.Open(ptNo, "IP1")
 
@@ -54,19 +54,19 @@ Public Class JobTests
 
         form.Post("__EVENTTARGET", "btnSave", "txtBriefHistory", "Fever for 3 days")
         Assert.Contains("ShowError('Warning','Enter date of event');", form.Page)
-        Assert.Equal("0", Db.Run($"SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'")(0))
+        Assert.Equal("0", Db.Run("SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo)(0))
 
         form.Post("__EVENTTARGET", "btnSave", "txtEventDate", EventDate, "txtBriefHistory", "Fever for 3 days",
                   "chkFever", "0", "chkUrgency", "0", "chkApnea", "0", "chkPosCulture", "0",
                   "txtName1", "Ceftriaxone", "txtStart1", "10/12/2026 10:00:00 AM", "txtDays1", "5", "txtName3", "Amikacin")
         Assert.Contains("ShowError('Info','Data Saved');", form.Page)
         Assert.Contains("ShowDialogforprint();", form.Page)
-        Dim serial As String = Db.Run($"SELECT UEN_SLNO FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'")(0)
+        Dim serial As String = Db.Run("SELECT UEN_SLNO FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo)(0)
         Assert.Equal(serial, form.Value("hdnNewPageMode"))
         Assert.Equal($"IP1|D01|H01|U01|Fever for 3 days|2026-12-10 09:30:00|Y|Y|N||Y|N",
                      Db.Run("SELECT IP_NO, DO_CODE, MH_CODE, US_CODE, UEC_BRIEFHISTORY, UED_EVENTDATE, UEC_ANYAGEFEVER, UEC_URGENCY, UEC_FREQUENCY, " &
-                            $"UEC_APNEA, UEC_POSITIVECULTURE, UEC_BLOODCULTURE FROM UTI_ENTRY WHERE UEN_SLNO = {serial}")(0))
-        Dim rows As String() = Db.Run($"SELECT UAN_CNT, UAC_NAME, UAD_STARTDATE, UAD_STOPDATE, UAC_DAYS FROM UTI_ENTRY_DETAIL WHERE UEN_SLNO = {serial} ORDER BY UAN_CNT")
+                            "UEC_APNEA, UEC_POSITIVECULTURE, UEC_BLOODCULTURE FROM UTI_ENTRY WHERE UEN_SLNO = @p0", serial)(0))
+        Dim rows As String() = Db.Run("SELECT UAN_CNT, UAC_NAME, UAD_STARTDATE, UAD_STOPDATE, UAC_DAYS FROM UTI_ENTRY_DETAIL WHERE UEN_SLNO = @p0 ORDER BY UAN_CNT", serial)
         Assert.Equal(10, rows.Length)
         Assert.Equal("1|Ceftriaxone|2026-12-10 10:00:00||5", rows(0))
         Assert.Equal("3|Amikacin|||", rows(2))
@@ -74,7 +74,7 @@ Public Class JobTests
         form.Post("__EVENTTARGET", "btnSave", "txtEventDate", EventDate, "txtBriefHistory", "Corrected history")
         Assert.Contains("ShowError('Info','Data Saved');", form.Page)
         Assert.Equal(serial, form.Value("hdnNewPageMode"))
-        Assert.Equal({serial & "|Corrected history"}, Db.Run($"SELECT UEN_SLNO, UEC_BRIEFHISTORY FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'"))
+        Assert.Equal({serial & "|Corrected history"}, Db.Run("SELECT UEN_SLNO, UEC_BRIEFHISTORY FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo))
     End Sub
 
     <Fact>
@@ -127,7 +127,7 @@ Public Class JobTests
         Assert.Contains("$('#tabs').show();", form.Page)
 
         form.Post("__EVENTTARGET", "btnSave", "txtEventDate", EventDate)
-        Assert.Equal("2", Db.Run($"SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'")(0))
+        Assert.Equal("2", Db.Run("SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo)(0))
         Assert.NotEqual(serial, form.Value("hdnNewPageMode"))
     End Sub
 

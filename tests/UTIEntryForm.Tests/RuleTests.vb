@@ -6,8 +6,9 @@ Public Class RuleTests
     <Fact>
     Public Sub TheLabGridHidesARepeatedProcedureColumnAndShowsTenResultsAtMost()
         Dim ptNo As String = NewPatient(46)
-        Dim results As String = String.Join(", ", Enumerable.Range(1, 11).Select(Function(d) $"('{ptNo}', 'IP1', 'LAB101', '2026-12-{d:00} 07:00:00', NULL, {d}, 'x')"))
-        Db.Run($"INSERT INTO LAB_RESULT VALUES {results};")
+        For d As Integer = 1 To 11
+            Db.Run("INSERT INTO LAB_RESULT VALUES (@p0, 'IP1', 'LAB101', @p1, NULL, @p2, 'x');", ptNo, $"2026-12-{d:00} 07:00:00", d)
+        Next
         Db.Run("UPDATE UTI_PROCEDURE_MAP SET PD_CODE = 'LAB101' WHERE UPN_COLUMN = 2;")
         Try
             Dim form As Browser = Browser.Open(ptNo, "IP1")
@@ -41,7 +42,7 @@ Public Class RuleTests
         form.Post("__EVENTTARGET", "btnSave", "txtEventDate", "10/12/2026 09:30:00 AM", "hdnNewPageMode", "x")
         Assert.Contains("ShowError('Error','Error while saving data');", form.Page)
         Assert.Equal(before + 2, LogLines())
-        Assert.Equal("0", Db.Run($"SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = '{ptNo}'")(0))
+        Assert.Equal("0", Db.Run("SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo)(0))
     End Sub
 
 End Class

@@ -71,29 +71,39 @@ Public Class Browser
 End Class
 
 ''' <summary>
-''' The site's database (UTI_DB, src/App_Data/UTIEntry.db by default), through the sqlite3 command.
+''' The site's database (UTI_DB, src/App_Data/UTIEntry.db by default), through Microsoft.Data.Sqlite.
 ''' Each test arranges a patient of its own.
 ''' </summary>
 Public Module Db
     Public ReadOnly DbPath As String = If(Environment.GetEnvironmentVariable("UTI_DB"),
         IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "../../../../../src/App_Data/UTIEntry.db")))
 
-    ''' <summary>Runs the SQL and returns the rows it selects, columns split by "|".</summary>
-    Public Function Run(ByVal sql As String) As String()
-        Dim info As New ProcessStartInfo("sqlite3", {DbPath}) With {.RedirectStandardInput = True, .RedirectStandardOutput = True}
-        Using p As Process = Process.Start(info)
-            p.StandardInput.Write(sql)
-            p.StandardInput.Close()
-            Dim output As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output.Split(ChrW(10), StringSplitOptions.RemoveEmptyEntries)
+    ''' <summary>Runs the SQL with the values as parameters @p0, @p1, ... (Nothing is NULL) and returns the rows it selects, columns joined by "|".</summary>
+    Public Function Run(ByVal sql As String, ParamArray values() As Object) As String()
+        Using con As New SqliteConnection("Data Source=" & DbPath), cmd As SqliteCommand = con.CreateCommand()
+            con.Open()
+            cmd.CommandText = sql
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
+            Next
+            Dim rows As New List(Of String)
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                Do
+                    While reader.Read()
+                        Dim cells(reader.FieldCount - 1) As Object
+                        reader.GetValues(cells)
+                        rows.Add(String.Join("|", cells))
+                    End While
+                Loop While reader.NextResult()
+            End Using
+            Return rows.ToArray()
         End Using
     End Function
 
     ''' <summary>A new admitted patient of that age, with number and admission "IP1".</summary>
     Public Function NewPatient(ByVal age As Integer) As String
         Dim ptNo As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 10)
-        Run($"INSERT INTO PATIENT VALUES ('{ptNo}', 'Test patient', {age}); INSERT INTO IP_ADMISSION VALUES ('{ptNo}', 'IP1', '2026-12-01 08:00:00');")
+        Run("INSERT INTO PATIENT VALUES (@p0, 'Test patient', @p1); INSERT INTO IP_ADMISSION VALUES (@p0, 'IP1', '2026-12-01 08:00:00');", ptNo, age)
         Return ptNo
     End Function
 

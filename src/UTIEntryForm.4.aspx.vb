@@ -61,9 +61,9 @@ Partial Class NS_UTIEntryForm
             _genFun.RunScript(Me, "SetPagination();", False)
 
         Catch ex As Exception
-            ' The error is logged and swallowed, so the caller cannot tell a failed load from an
-            ' empty one.
+            ' The error is logged and shown, so the user can tell a failed load from an empty one.
             _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            RunScript("ShowError('Error','Error while loading data');", True)
         End Try
     End Sub
 

@@ -371,9 +371,10 @@ Partial Public Class NS_UTIEntryForm
             End If
 
         Catch ex As Exception
-            ' The exception is logged with the method name, message and raw URL, then swallowed.
-            ' The page still renders with whatever was filled before the failure.
+            ' The exception is logged with the method name, message and raw URL, and the user is
+            ' told. The page still renders with whatever was filled before the failure.
             _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            RunScript("ShowError('Error','Error while loading data');", True)
         End Try
 
     End Sub

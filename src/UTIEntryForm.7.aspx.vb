@@ -43,7 +43,7 @@ Partial Public Class NS_UTIEntryForm
             ' hidden below, and the whole table is hidden when all four codes are empty.
             If objDataTable1.Rows.Count > 0 Then
                 For Each objDatarow As DataRow In objDataTable1.Rows
-                    If Not IsNothing(objDatarow("ProDesc")) Then
+                    If Not IsDBNull(objDatarow("ProDesc")) Then
                         ' Column one takes the first row's code without any duplicate test.
                         If intProcCount = 0 Then
                             Me.hdnProc1.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
@@ -75,7 +75,7 @@ Partial Public Class NS_UTIEntryForm
                                 Me.hdnProc3.Value = ""
                             End If
 
-                        Else
+                        ElseIf intProcCount = 3 Then
                             Me.hdnProc4.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
                             ' The fourth code must differ from all three earlier hidden values.
                             ' intProc4Bool records that it was kept.
@@ -102,50 +102,51 @@ Partial Public Class NS_UTIEntryForm
                 If recordCount = 0 Then
                     RunScript("$('#tblLabResults').css('display','none');", True)
                 End If
-                ' Slots follow the row order of the results table, so row i fills slot i + 1. Rows
-                ' after the tenth get no slot. A row with a null TSD_ENTDATE leaves its slot
-                ' empty, and that date row is hidden further down.
+                ' Slots follow the row order of the results table, one slot to each entry time: a
+                ' row whose TSD_ENTDATE repeats the row before it (the rows come oldest first)
+                ' shares that row's slot. Times after the tenth get no slot. A null TSD_ENTDATE
+                ' leaves its slot empty, and that date row is hidden further down.
+                Dim intSlot As Integer = -1
                 For i As Integer = 0 To recordCount - 1
+                    If i = 0 OrElse Not objDataTable.Rows(i).Item("TSD_ENTDATE").Equals(objDataTable.Rows(i - 1).Item("TSD_ENTDATE")) Then intSlot = intSlot + 1
                     If Not IsDBNull(objDataTable.Rows(i).Item("TSD_ENTDATE")) Then
-                        If i = 0 Then
+                        If intSlot = 0 Then
                             ' The invariant culture and the 12-hour pattern with tt give English
                             ' AM/PM text, whatever the server culture. This text is for display
                             ' only.
                             Me.txtLabDate1.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            ' This stores the date value converted to text, not the display
-                            ' format. Every later Select compares TSD_ENTDATE with this hidden
-                            ' text, so it must keep the same form as the row value. The txtLabDate
-                            ' display text is never used for matching.
-                            Me.hdntxtLabDate1.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 1 Then
+                            ' This stores the date value as round-trip text, fractional seconds
+                            ' included, not the display format. Every later Select compares
+                            ' TSD_ENTDATE with this hidden text, so it must keep the whole row
+                            ' value. The txtLabDate display text is never used for matching.
+                            Me.hdntxtLabDate1.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 1 Then
                             Me.txtLabDate2.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate2.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 2 Then
+                            Me.hdntxtLabDate2.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 2 Then
                             Me.txtLabDate3.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate3.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 3 Then
+                            Me.hdntxtLabDate3.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 3 Then
                             Me.txtLabDate4.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate4.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 4 Then
+                            Me.hdntxtLabDate4.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 4 Then
                             Me.txtLabDate5.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            ' Calling ToString on the boxed date gives the same text as the
-                            ' implicit conversion used for the other slots.
-                            Me.hdntxtLabDate5.Value = objDataTable.Rows(i).Item("TSD_ENTDATE").ToString
-                        ElseIf i = 5 Then
+                            Me.hdntxtLabDate5.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 5 Then
                             Me.txtLabDate6.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate6.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 6 Then
+                            Me.hdntxtLabDate6.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 6 Then
                             Me.txtLabDate7.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate7.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 7 Then
+                            Me.hdntxtLabDate7.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 7 Then
                             Me.txtLabDate8.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate8.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 8 Then
+                            Me.hdntxtLabDate8.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 8 Then
                             Me.txtLabDate9.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate9.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
-                        ElseIf i = 9 Then
+                            Me.hdntxtLabDate9.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
+                        ElseIf intSlot = 9 Then
                             Me.txtLabDate10.InnerText = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("dd/MM/yyyy hh:mm:ss tt", CultureInfo.InvariantCulture)
-                            Me.hdntxtLabDate10.Value = objDataTable.Rows(i).Item("TSD_ENTDATE")
+                            Me.hdntxtLabDate10.Value = CDate(objDataTable.Rows(i).Item("TSD_ENTDATE")).ToString("o", CultureInfo.InvariantCulture)
                         End If
                     End If
                 Next
@@ -875,9 +876,11 @@ Partial Public Class NS_UTIEntryForm
             End If
             'End
         Catch ex As Exception
-            ' The exception is logged and not rethrown. The page then renders with whatever
-            ' labels, dates and cells were filled before the failure.
+            ' The exception is logged and not rethrown, and the user is told the results did not
+            ' load. The page then renders with whatever labels, dates and cells were filled before
+            ' the failure.
             _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Current.Request.RawUrl, ex, "", "")
+            RunScript("ShowError('Error','Error while loading data');", True)
         End Try
     End Sub
 #End Region

@@ -80,8 +80,7 @@ Partial Public Class NS_UTIEntryForm
 
     ''' <summary>
     ''' Copies the form into _UTIEntryDto (the header plus lab and antibiotic row 1) and nine more
-    ''' row DTOs. An exception here is only logged, and btnSave_ServerClick still goes on to save
-    ''' whatever was filled.
+    ''' row DTOs. An exception here is logged and passed on, so btnSave_ServerClick saves nothing.
     ''' </summary>
     Public Sub FillUTIEntryDTO()
         Try
@@ -99,8 +98,8 @@ Partial Public Class NS_UTIEntryForm
             _UTIEntryDto.EventTypes = txtEventTypes.Value
             _UTIEntryDto.PatTransfer = txtPatTransferTo.Value
             ' Only the symptom group matching the age is copied. The other group's fields stay
-            ' unset on the DTO.
-            If hdnAgeComp.Value = 1 Then
+            ' unset on the DTO, and with no age (an empty flag) neither group is copied.
+            If hdnAgeComp.Value = "1" Then
                 ' Checkboxes are stored as "Y" or "N", never as empty.
                 _UTIEntryDto.PatAnyFever = IIf(chkFever.Checked, "Y", "N")
                 _UTIEntryDto.PatAnyUrgency = IIf(chkUrgency.Checked, "Y", "N")
@@ -109,7 +108,7 @@ Partial Public Class NS_UTIEntryForm
                 _UTIEntryDto.PatAnySuprapubic = IIf(chkSupTenderness.Checked, "Y", "N")
                 _UTIEntryDto.PatAnyVertebral = IIf(chkVertebralAngle.Checked, "Y", "N")
                 _UTIEntryDto.PatAnyPain = IIf(chkPainTenderness.Checked, "Y", "N")
-            ElseIf hdnAgeComp.Value = 0 Then
+            ElseIf hdnAgeComp.Value = "0" Then
                 _UTIEntryDto.PatBelowFever = IIf(chkBelowAgeFever.Checked, "Y", "N")
                 _UTIEntryDto.PatBelowHypothermia = IIf(chkHypothermia.Checked, "Y", "N")
                 _UTIEntryDto.PatBelowApnea = IIf(chkApnea.Checked, "Y", "N")
@@ -264,6 +263,7 @@ Partial Public Class NS_UTIEntryForm
             _UTIEntryDto.NewPageMode = hdnNewPageMode.Value
         Catch ex As Exception
             _genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            Throw
         End Try
     End Sub
 
@@ -323,6 +323,15 @@ Partial Public Class NS_UTIEntryForm
             RunScript("$('#tabs').css('height','505px');", True)
         Catch ex As Exception
             _genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            ' As after a failed save: the user is told, the entered data stays, and the layout is
+            ' restored.
+            RunScript("ShowError('Error','Error while saving data');", True)
+            GetPatientAge()
+            LoadMappedProcedureResults()
+            RunScript("$('#tabs').tabs();Setwindow();", True)
+            RunScript("DateReset();", True)
+            RunScript("SetMainWindow();", True)
+            RunScript("$('#tabs').css('height','505px');", True)
         End Try
     End Sub
 

@@ -28,7 +28,8 @@ Public Class JobTests
     Public Sub OpenShowsTheSymptomsForTheAgeTheLabGridAndTheRecordedDiagnoses(ByVal age As Integer, ByVal hiddenList As String, ByVal ageComp As String)
         Dim ptNo As String = NewPatient(age)
         Db.Run("INSERT INTO IP_DIAGNOSIS VALUES (@p0, 'IP1', 'N39.0', 'Urinary tract infection'), (@p0, 'IP1', 'E11.9', 'Type 2 diabetes'); " &
-               "INSERT INTO LAB_RESULT VALUES (@p0, 'IP1', 'LAB101', '2026-12-01 10:05:00', NULL, 14200, 'cells/cumm'), " &
+               "INSERT INTO LAB_RESULT VALUES (@p0, 'IP1', 'LAB101', '2026-12-01 10:05:00.250', NULL, 14200, 'cells/cumm'), " &
+               "(@p0, 'IP1', 'LAB205', '2026-12-01 10:05:00.250', 'Pus cells 10', NULL, '/hpf'), " &
                "(@p0, 'IP1', 'MIC310', '2026-12-03 08:45:00', 'E. coli', NULL, 'CFU/ml');", ptNo)
 
         Dim form As Browser = Browser.Open(ptNo, "IP1")
@@ -41,7 +42,8 @@ Public Class JobTests
         Assert.Equal("01/12/2026 10:05:00 AM", form.Text("txtLabDate1"))
         Assert.Equal("14200 cells/cumm", form.Text("txtLabTLC1"))
         Assert.Equal("E. coli CFU/ml", form.Text("txtUrineCS2"))
-        Assert.Equal("", form.Text("txtUrineRE1"))
+        Assert.Equal("Pus cells 10 /hpf", form.Text("txtUrineRE1"))
+        Assert.Equal("", form.Text("txtUrineCS1"))
         Assert.Contains("$('#labRes3').css('display','none');", form.Page)
         Assert.Equal("", form.Value("txtEventDate"))
         Assert.Equal("", form.Text("txtBriefHistory"))
@@ -75,6 +77,21 @@ Public Class JobTests
         Assert.Contains("ShowError('Info','Data Saved');", form.Page)
         Assert.Equal(serial, form.Value("hdnNewPageMode"))
         Assert.Equal({serial & "|Corrected history"}, Db.Run("SELECT UEN_SLNO, UEC_BRIEFHISTORY FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo))
+    End Sub
+
+    <Fact>
+    Public Sub SaveOfAPatientWithoutRecordedAgeStoresAllTenRows()
+        Dim ptNo As String = NewPatient(46)
+        Db.Run("UPDATE PATIENT SET PTN_YEARAGE = NULL WHERE PT_NO = @p0", ptNo)
+        Dim form As Browser = Browser.Open(ptNo, "IP1")
+
+        form.Post("__EVENTTARGET", "btnSave", "txtEventDate", EventDate, "txtName1", "Ceftriaxone", "txtDM", "Yes")
+
+        Assert.Contains("ShowError('Info','Data Saved');", form.Page)
+        Assert.Equal({"Yes"}, Db.Run("SELECT UEC_DM FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo))
+        Dim rows As String() = Db.Run("SELECT d.UAC_NAME FROM UTI_ENTRY_DETAIL d JOIN UTI_ENTRY e ON e.UEN_SLNO = d.UEN_SLNO WHERE e.PT_NO = @p0 ORDER BY d.UAN_CNT", ptNo)
+        Assert.Equal(10, rows.Length)
+        Assert.Equal("Ceftriaxone", rows(0))
     End Sub
 
     <Fact>

@@ -43,6 +43,18 @@ Public Class RuleTests
         Assert.Contains("ShowError('Error','Error while saving data');", form.Page)
         Assert.Equal(before + 2, LogLines())
         Assert.Equal("0", Db.Run("SELECT COUNT(*) FROM UTI_ENTRY WHERE PT_NO = @p0", ptNo)(0))
+
+        ' Without the signed-in session the form cannot be filled in, so nothing is saved, and
+        ' the page keeps its layout.
+        Dim entries As String = Db.Run("SELECT COUNT(*) FROM UTI_ENTRY")(0)
+        form = New Browser()
+        form.Open($"/NS/UTIEntryForm.aspx?Pt_No={ptNo}&IpNo=IP1&DoCode=D01")
+        form.Post("__EVENTTARGET", "btnSave", "txtEventDate", "10/12/2026 09:30:00 AM")
+        Assert.Contains("ShowError('Error','Error while saving data');", form.Page)
+        Assert.DoesNotContain("ShowError('Info','Data Saved');", form.Page)
+        Assert.Contains("$('#tblPatOptionBelowAge').css('display','none');", form.Page)
+        Assert.Contains("SetMainWindow();", form.Page)
+        Assert.Equal(entries, Db.Run("SELECT COUNT(*) FROM UTI_ENTRY")(0))
     End Sub
 
 End Class

@@ -4,6 +4,9 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 Imports System.Web
 Imports System.Web.Script.Serialization
+Imports System.Web.Services
+Imports CylazaFx40.Sysatro.CAS.Domain
+Imports System.Web.UI.HtmlControls
 
 Partial Public Class NS_UTIEntryForm
     Inherits System.Web.UI.Page
@@ -18,6 +21,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents POne As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents PTwo As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents PThree As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    'Box1
     Protected WithEvents txtDiagnosis As Global.System.Web.UI.HtmlControls.HtmlTextArea
     Protected WithEvents btnDiagnosis As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents txtSearch As Global.System.Web.UI.HtmlControls.HtmlInputText
@@ -32,6 +36,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents txtCatheterDays As Global.System.Web.UI.HtmlControls.HtmlInputText
     Protected WithEvents txtEventTypes As Global.System.Web.UI.HtmlControls.HtmlInputText
     Protected WithEvents txtPatTransferTo As Global.System.Web.UI.HtmlControls.HtmlInputText
+    'Box1 Checklists
     ''' <summary>
     ''' An unchecked checkbox sends nothing in a form post, so on postback Checked reads False both
     ''' for a box the user cleared and for one that was never rendered inside the form.
@@ -49,6 +54,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents chkBradycardia As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
     Protected WithEvents chkVomiting As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
     Protected WithEvents chkBelowAgeDysuria As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
+    'Box2
     Protected WithEvents chkBloodCulture As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
     Protected WithEvents chkPosCulture As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
     Protected WithEvents chkLabMicro As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
@@ -62,6 +68,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents lblSecondProc As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents lblThirdProc As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents lblForthProc As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    'Lab 1
     Protected WithEvents txtLabDate1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     ''' <summary>
     ''' Lab rows 1 to 10 share one pattern. The date, TLC, UrineRE, UrineCS and BloodCS cells are
@@ -79,6 +86,7 @@ Partial Public Class NS_UTIEntryForm
     ''' row needs a new set of fields here and matching ids in the markup.
     ''' </summary>
     Protected WithEvents labRes1 As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    'Lab 2
     Protected WithEvents txtLabDate2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents hdntxtLabDate2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     Protected WithEvents txtLabTLC2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -86,6 +94,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents txtUrineCS2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents txtBloodCS2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents labRes2 As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    'Lab 3
     Protected WithEvents txtLabDate3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents hdntxtLabDate3 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     Protected WithEvents txtLabTLC3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -93,6 +102,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents txtUrineCS3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents txtBloodCS3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents labRes3 As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    'Lab 4
     Protected WithEvents txtLabDate4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents hdntxtLabDate4 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     Protected WithEvents txtLabTLC4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -100,6 +110,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents txtUrineCS4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents txtBloodCS4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents labRes4 As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    'Lab 5
     Protected WithEvents txtLabDate5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents hdntxtLabDate5 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     Protected WithEvents txtLabTLC5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -107,6 +118,7 @@ Partial Public Class NS_UTIEntryForm
     Protected WithEvents txtUrineCS5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents txtBloodCS5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents labRes5 As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    'Lab 6
     Protected WithEvents txtLabDate6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents hdntxtLabDate6 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     Protected WithEvents txtLabTLC6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl

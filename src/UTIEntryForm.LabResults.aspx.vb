@@ -21,12 +21,9 @@ Partial Public Class NS_UTIEntryForm
             ' objDataTable holds all result rows for the patient. objDatatTable is scratch space
             ' that holds the matches for one cell at a time.
             Dim objDataTable As New DataTable, objDatatTable As New DataTable
-            ' intProc1Bool is reused as the match count for every cell, not only the first
-            ' procedure.
-            Dim intProc1Bool As Integer = 0, rowCount As Integer = 10, intProcCount As Integer = 0, recordCount As Integer = 0
-            Dim objDTLabResult As New DataTable
-            Dim intIsDup As Integer = 0, intProc3Bool As Integer = 0, intProc4Bool As Integer = 0
-            Dim objDataTable1 As New DataTable
+            Dim intMatchCount As Integer = 0, intProcCount As Integer = 0, recordCount As Integer = 0
+            Dim intProc2Bool As Integer = 0, intProc3Bool As Integer = 0, intProc4Bool As Integer = 0
+            Dim objMappedProcedures As New DataTable
 
             ' Request's default indexer looks up the name across the query string, form, cookies
             ' and server variables. An absent name yields Nothing.
@@ -37,25 +34,25 @@ Partial Public Class NS_UTIEntryForm
 
             ' The order of these rows decides the column order: the first row fills column one,
             ' the second fills column two, and so on.
-            objDataTable1 = objBLL.LoadMappedProcedures()
+            objMappedProcedures = objBLL.LoadMappedProcedures()
 
             ' With no mapped procedures, no date slot is filled here. Every date row is then
             ' hidden below, and the whole table is hidden when all four codes are empty.
-            If objDataTable1.Rows.Count > 0 Then
-                For Each objDatarow As DataRow In objDataTable1.Rows
+            If objMappedProcedures.Rows.Count > 0 Then
+                For Each objDatarow As DataRow In objMappedProcedures.Rows
                     If Not IsDBNull(objDatarow("ProDesc")) Then
                         ' Column one takes the first row's code without any duplicate test.
                         If intProcCount = 0 Then
-                            Me.hdnProc1.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
-                            Me.lblFirstProc.InnerText = objDataTable1.Rows(intProcCount)("ProDesc").ToString
+                            Me.hdnProc1.Value = objMappedProcedures.Rows(intProcCount)("ProCode").ToString
+                            Me.lblFirstProc.InnerText = objMappedProcedures.Rows(intProcCount)("ProDesc").ToString
                         ElseIf intProcCount = 1 Then
-                            Me.hdnProc2.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
+                            Me.hdnProc2.Value = objMappedProcedures.Rows(intProcCount)("ProCode").ToString
 
                             ' A second code equal to the first is cleared, and its label is left
-                            ' unset. intIsDup becomes 1 only when the second code is kept.
+                            ' unset. intProc2Bool records that it was kept.
                             If Me.hdnProc2.Value <> Me.hdnProc1.Value Then
-                                intIsDup = 1
-                                Me.lblSecondProc.InnerText = objDataTable1.Rows(intProcCount)("ProDesc").ToString
+                                intProc2Bool = 1
+                                Me.lblSecondProc.InnerText = objMappedProcedures.Rows(intProcCount)("ProDesc").ToString
                             Else
                                 ' Clearing the code hides the second column later. A Select with
                                 ' an empty code matches only rows whose PD_CODE is an empty
@@ -64,24 +61,24 @@ Partial Public Class NS_UTIEntryForm
                             End If
 
                         ElseIf intProcCount = 2 Then
-                            Me.hdnProc3.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
+                            Me.hdnProc3.Value = objMappedProcedures.Rows(intProcCount)("ProCode").ToString
                             ' The third code is kept only when it differs from both earlier hidden
                             ' values. intProc3Bool records that it was kept.
                             If Me.hdnProc3.Value <> Me.hdnProc1.Value And Me.hdnProc3.Value <> Me.hdnProc2.Value Then
                                 intProc3Bool = 1
-                                Me.lblThirdProc.InnerText = objDataTable1.Rows(intProcCount)("ProDesc").ToString
+                                Me.lblThirdProc.InnerText = objMappedProcedures.Rows(intProcCount)("ProDesc").ToString
                             Else
                                 ' The cleared code hides the third column later, in the same way.
                                 Me.hdnProc3.Value = ""
                             End If
 
                         ElseIf intProcCount = 3 Then
-                            Me.hdnProc4.Value = objDataTable1.Rows(intProcCount)("ProCode").ToString
+                            Me.hdnProc4.Value = objMappedProcedures.Rows(intProcCount)("ProCode").ToString
                             ' The fourth code must differ from all three earlier hidden values.
                             ' intProc4Bool records that it was kept.
                             If Me.hdnProc4.Value <> Me.hdnProc1.Value And Me.hdnProc4.Value <> Me.hdnProc2.Value And Me.hdnProc4.Value <> Me.hdnProc3.Value Then
                                 intProc4Bool = 1
-                                Me.lblForthProc.InnerText = objDataTable1.Rows(intProcCount)("ProDesc").ToString
+                                Me.lblForthProc.InnerText = objMappedProcedures.Rows(intProcCount)("ProDesc").ToString
 
                             Else
                                 ' The cleared code hides the fourth column later.
@@ -167,7 +164,7 @@ Partial Public Class NS_UTIEntryForm
                 ' The flag is set only on this pass. So the column stays hidden whenever the
                 ' second code was not kept here, even if the hidden field holds a value that this
                 ' pass did not set.
-                If Me.hdnProc2.Value = String.Empty Or intIsDup = 0 Then
+                If Me.hdnProc2.Value = String.Empty Or intProc2Bool = 0 Then
                     RunScript("$('#SecondProc').css('display','none');", True)
                     RunScript("$('.clsSecondProc').css('display','none');", True)
                 End If
@@ -187,8 +184,8 @@ Partial Public Class NS_UTIEntryForm
                 ' InvalidOperationException on an empty sequence. That is why the match count is
                 ' taken first and the copy happens only when it is above zero. The same guard is
                 ' repeated for every date and procedure below.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     ' When several rows share the date and code, only Rows(0) is shown.
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
@@ -209,14 +206,14 @@ Partial Public Class NS_UTIEntryForm
                     ' never read again.
                     objDatatTable.Reset()
                     ' The next block overwrites the count before testing it.
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
                 ' The second column's cells take the hdnProc2 code, the third the hdnProc3 code,
                 ' and the fourth the hdnProc4 code. The first column uses hdnProc1. The cell
                 ' controls are txtLabTLC, txtUrineRE, txtUrineCS and txtBloodCS, in that order.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then 'No need of this Check
@@ -227,12 +224,12 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
                 ' A cleared third code makes this filter match only rows with an empty PD_CODE.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then 'No Need of this Check
@@ -243,12 +240,12 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
                 ' A cleared fourth code behaves the same way in this filter.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate1.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then 'No Need of this Check
@@ -259,7 +256,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
             Else
@@ -273,8 +270,8 @@ Partial Public Class NS_UTIEntryForm
             If Me.txtLabDate2.InnerText <> "" Then
                 ' This block repeats the first date's pattern for slot two. It uses hdntxtLabDate2
                 ' for matching and the cells ending in 2.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -285,10 +282,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -299,11 +296,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -314,11 +311,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate2.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -329,7 +326,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot two is empty when fewer than two result rows came back or the second row's
@@ -341,8 +338,8 @@ Partial Public Class NS_UTIEntryForm
             'For 3rd Date
             If Me.txtLabDate3.InnerText <> "" Then
                 ' Same pattern for slot three, using hdntxtLabDate3 and the cells ending in 3.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -353,10 +350,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -367,11 +364,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -382,11 +379,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate3.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -397,7 +394,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot three is empty when there are fewer than three rows or its date was null.
@@ -408,8 +405,8 @@ Partial Public Class NS_UTIEntryForm
             'For 4th Date
             If Me.txtLabDate4.InnerText <> "" Then
                 ' Same pattern for slot four, using hdntxtLabDate4 and the cells ending in 4.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -420,10 +417,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -434,11 +431,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -449,11 +446,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate4.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -464,7 +461,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot four is empty when there are fewer than four rows or its date was null.
@@ -476,8 +473,8 @@ Partial Public Class NS_UTIEntryForm
             If Me.txtLabDate5.InnerText <> "" Then
                 ' Same pattern for slot five. Its hidden date was set through an explicit ToString
                 ' but holds the same text form.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -488,10 +485,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -502,11 +499,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -517,11 +514,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate5.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -532,7 +529,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot five is empty when there are fewer than five rows or its date was null.
@@ -543,8 +540,8 @@ Partial Public Class NS_UTIEntryForm
             'For 6th Date
             If Me.txtLabDate6.InnerText <> "" Then
                 ' Same pattern for slot six, using hdntxtLabDate6 and the cells ending in 6.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -555,10 +552,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -569,11 +566,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -584,11 +581,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate6.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -599,7 +596,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot six is empty when there are fewer than six rows or its date was null.
@@ -610,8 +607,8 @@ Partial Public Class NS_UTIEntryForm
             'For 7th Date
             If Me.txtLabDate7.InnerText <> "" Then
                 ' Same pattern for slot seven, using hdntxtLabDate7 and the cells ending in 7.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -622,10 +619,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -636,11 +633,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -651,11 +648,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate7.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -666,7 +663,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot seven is empty when there are fewer than seven rows or its date was null.
@@ -677,8 +674,8 @@ Partial Public Class NS_UTIEntryForm
             'For 8th Date
             If Me.txtLabDate8.InnerText <> "" Then
                 ' Same pattern for slot eight, using hdntxtLabDate8 and the cells ending in 8.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -689,10 +686,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -703,11 +700,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -718,11 +715,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate8.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -733,7 +730,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot eight is empty when there are fewer than eight rows or its date was null.
@@ -744,8 +741,8 @@ Partial Public Class NS_UTIEntryForm
             'For 9th Date
             If Me.txtLabDate9.InnerText <> "" Then
                 ' Same pattern for slot nine, using hdntxtLabDate9 and the cells ending in 9.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -756,10 +753,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -770,11 +767,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -785,11 +782,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate9.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -800,7 +797,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot nine is empty when there are fewer than nine rows or its date was null.
@@ -812,8 +809,8 @@ Partial Public Class NS_UTIEntryForm
             If Me.txtLabDate10.InnerText <> "" Then
                 ' Same pattern for the last slot, using hdntxtLabDate10 and the cells ending in
                 ' 10. Result rows after the tenth are never shown.
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc1.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -824,10 +821,10 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc2.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -838,11 +835,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc3.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -853,11 +850,11 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
 
-                intProc1Bool = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
-                If intProc1Bool > 0 Then
+                intMatchCount = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").Length
+                If intMatchCount > 0 Then
                     objDatatTable = objDataTable.Select("TSD_ENTDATE = '" & Me.hdntxtLabDate10.Value & "' AND PD_CODE = '" & Me.hdnProc4.Value & "'").CopyToDataTable
 
                     If objDatatTable.Rows.Count > 0 Then
@@ -868,7 +865,7 @@ Partial Public Class NS_UTIEntryForm
                         End If
                     End If
                     objDatatTable.Reset()
-                    intProc1Bool = 0
+                    intMatchCount = 0
                 End If
             Else
                 ' Slot ten is empty when there are fewer than ten rows or its date was null.

@@ -26,11 +26,9 @@ Partial Public Class NS_UTIEntryForm
         Try
 
             Dim dtPrevDataToLoad As New DataTable
-            Dim dtPrevAntibioToLoad As New DataTable
 
             Dim dtAntibioEntry As New DataTable
             Dim objBllUTI As New UTIEntryBLL
-            Dim Cntr As Integer = 1
 
             ' The request's DoCode, Pt_No and IpNo replace whatever the caller passed, so a caller
             ' cannot load a different patient or episode by argument.
@@ -43,7 +41,6 @@ Partial Public Class NS_UTIEntryForm
             ClearLabResultValues()
 
             dtPrevDataToLoad.Clear()
-            dtPrevAntibioToLoad.Clear()
             dtAntibioEntry.Clear()
 
             ' Both tables are fetched before any control is touched. A failure in either fetch

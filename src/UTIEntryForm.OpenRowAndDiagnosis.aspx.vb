@@ -17,7 +17,6 @@ Partial Class NS_UTIEntryForm
 
     Protected Sub RptItemDetails_ItemCommand(ByVal source As System.Object, ByVal e As System.Web.UI.WebControls.RepeaterCommandEventArgs) Handles RptItemDetails.ItemCommand
         Try
-            Dim iRtnResult As Integer = 0
             Select Case e.CommandName
                 Case "ViewRow"
                     ' If the row has no hidReqSlNo hidden input, the cast fails; the exception is

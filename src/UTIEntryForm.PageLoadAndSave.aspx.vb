@@ -291,7 +291,6 @@ Partial Public Class NS_UTIEntryForm
             End If
             FillUTIEntryDTO()
             Dim Saved As Boolean
-            Dim CertNo As String = ""
 
             Saved = bll.SaveUTIFormEntry(_UTIEntryDto, _UTIEntrylistDto)
             If Saved = True Then
@@ -299,8 +298,7 @@ Partial Public Class NS_UTIEntryForm
                 ' Only the first save of a new entry fetches the serial number. Later saves keep
                 ' the stored value, which is sent as NewPageMode.
                 If hdnNewPageMode.Value = "" Then
-                    CertNo = bll.LoadUTIMaxSlno(Request("Pt_No"), Request("IpNo"), Request("DoCode"))
-                    hdnNewPageMode.Value = CertNo
+                    hdnNewPageMode.Value = bll.LoadUTIMaxSlno(Request("Pt_No"), Request("IpNo"), Request("DoCode"))
 
                 End If
                 ' The saved entry is reloaded by patient, admission, doctor and serial number
